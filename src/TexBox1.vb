@@ -1,0 +1,3 @@
+Class TexBox1
+
+    End Class

@@ -18,8 +18,8 @@ Public Class Gama1
         s = s1 / 2.54
 
         ' Both are halved for the formulas and doubled back after CR.
-        r = Val(r / 2)
-        rx = Val(rx / 2)
+        r = r / 2
+        rx = rx / 2
 
         ' These ratios have no unit, so only using the same unit for all three sizes matters.
         Cantidad1 = (4 * s * s - de * de + dr * dr) / (4 * s * dr)
@@ -50,12 +50,12 @@ Public Class Gama1
         rx = rx * 2
         Ft = (948 / f1) * (Ldr / 360) * 12 * 2.54                              'longitud del gamma cm
 
-        Textbox8.Text = Val(CR)
-        Textbox9.Text = Val(Ft)
+        Textbox8.Text = CR
+        Textbox9.Text = Ft
         ' For f1 = 14: 75 / 14 * 0.98 = 5.25 m.
-        TextBox10.Text = (Val(75 / f1)) * 0.98
-        TextBox11.Text = (Val(150 / f1)) * 0.98
-        TextBox12.Text = (Val(306 / f1)) * 0.99
+        TextBox10.Text = (75 / f1) * 0.98
+        TextBox11.Text = (150 / f1) * 0.98
+        TextBox12.Text = (306 / f1) * 0.99
 
 
 

@@ -91,7 +91,6 @@ Public Class Gama1
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
-        Dim f1 As Single = Val(TextBox1.Text)
 
     End Sub
 
